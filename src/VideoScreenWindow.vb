@@ -1,0 +1,3 @@
+Public Class VideoScreenWindow
+
+End Class
