@@ -83,13 +83,13 @@ Public Class Form1Tests
                 image.Save(Frame(number))
             End Using
         Next
-        Dim screen = WindowsApplication1.My.MyProject.Forms.VideoScreenWindow.VideoScreen
+        Dim videoScreen = WindowsApplication1.My.MyProject.Forms.VideoScreenWindow.VideoScreen
         Dim widths As New List(Of Integer)
         Main.CheckBox1.Checked = True
         Main.REC.PerformClick()
         PumpUntil(Function()
-                      If screen.Image IsNot Nothing AndAlso (widths.Count = 0 OrElse widths(widths.Count - 1) <> screen.Image.Width) Then
-                          widths.Add(screen.Image.Width)
+                      If videoScreen.Image IsNot Nothing AndAlso (widths.Count = 0 OrElse widths(widths.Count - 1) <> videoScreen.Image.Width) Then
+                          widths.Add(videoScreen.Image.Width)
                       End If
                       If Main.FileNUM.Text = "3" Then Main.STP.PerformClick()
                       Return Not Main.RECScreen.Enabled
