@@ -15,7 +15,12 @@ Public Class Form1
             FileNUM.Text = FileNUM.Text + 1
             ' Parts are joined as-is, so the folder needs a trailing separator and the type a
             ' leading dot, e.g. "C:\rec\" & "7" & ".png".
-            VideoScreenWindow.VideoScreen.Load(folder & number & ext)
+            ' Past the last saved frame, playback ends as Stop would end it.
+            If IO.File.Exists(folder & number & ext) Then
+                VideoScreenWindow.VideoScreen.Load(folder & number & ext)
+            Else
+                RECScreen.Enabled = False
+            End If
         Else
 
             ' Only the primary screen is captured, from its top-left corner.

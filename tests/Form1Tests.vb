@@ -77,7 +77,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub PlaybackShowsSavedFramesInOrder()
+    Public Sub PlaybackShowsSavedFramesInOrderAndEndsAfterTheLast()
         For number = 0 To 2
             Using image As New Bitmap(10 * (number + 1), 10)
                 image.Save(Frame(number))
@@ -91,7 +91,6 @@ Public Class Form1Tests
                       If videoScreen.Image IsNot Nothing AndAlso (widths.Count = 0 OrElse widths(widths.Count - 1) <> videoScreen.Image.Width) Then
                           widths.Add(videoScreen.Image.Width)
                       End If
-                      If Main.FileNUM.Text = "3" Then Main.STP.PerformClick()
                       Return Not Main.RECScreen.Enabled
                   End Function)
         Assert.Equal({10, 20, 30}, widths)
