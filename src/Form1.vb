@@ -40,6 +40,8 @@ Public Class Form1
                 FileNUM.Text = FileNUM.Text + 1
                 Bmp.Save(folder & number & ext)
             End With
+            Grfx.Dispose()
+            Bmp.Dispose()
         End If
     End Sub
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click

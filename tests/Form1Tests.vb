@@ -49,6 +49,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub RecordingReleasesEachFrame()
+        Main.INT10.PerformClick()
+        Dim before = Process.GetCurrentProcess().WorkingSet64
+        Main.REC.PerformClick()
+        PumpUntil(Function() File.Exists(Frame(12)))
+        Dim frameBytes = 4L * Screen.PrimaryScreen.Bounds.Width * Screen.PrimaryScreen.Bounds.Height
+        Assert.True(Process.GetCurrentProcess().WorkingSet64 - before < 6 * frameBytes)
+    End Sub
+
+    <Fact>
     Public Sub StopEndsRecording()
         Main.REC.PerformClick()
         PumpUntil(Function() File.Exists(Frame(0)))
