@@ -50,12 +50,11 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub RecordingReleasesEachFrame()
-        Main.INT10.PerformClick()
         Dim before = Process.GetCurrentProcess().WorkingSet64
         Main.REC.PerformClick()
-        PumpUntil(Function() File.Exists(Frame(12)))
+        PumpUntil(Function() File.Exists(Frame(8)))
         Dim frameBytes = 4L * Screen.PrimaryScreen.Bounds.Width * Screen.PrimaryScreen.Bounds.Height
-        Assert.True(Process.GetCurrentProcess().WorkingSet64 - before < 6 * frameBytes)
+        Assert.True(Process.GetCurrentProcess().WorkingSet64 - before < 4 * frameBytes)
     End Sub
 
     <Fact>
