@@ -56,32 +56,32 @@ Public Class Form1
     Private Sub INT10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT10.Click
         Label1.Text = "100 FPS"
         ' The shown rate is 1000 ms divided by the interval, e.g. 1000 / 50 = 20.
-        RECScreen.Interval = "10"
+        RECScreen.Interval = 10
     End Sub
 
     Private Sub INT50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT50.Click
         Label1.Text = "20 FPS"
-        RECScreen.Interval = "50"
+        RECScreen.Interval = 50
     End Sub
 
     Private Sub INT100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT100.Click
         Label1.Text = "10 FPS"
-        RECScreen.Interval = "100"
+        RECScreen.Interval = 100
     End Sub
 
     Private Sub INT250_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT250.Click
         Label1.Text = "4 FPS"
-        RECScreen.Interval = "250"
+        RECScreen.Interval = 250
     End Sub
 
     Private Sub INT500_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT500.Click
         Label1.Text = "2 FPS"
-        RECScreen.Interval = "500"
+        RECScreen.Interval = 500
     End Sub
 
     Private Sub INT1000_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT1000.Click
         Label1.Text = "1 FPS"
-        RECScreen.Interval = "1000"
+        RECScreen.Interval = 1000
     End Sub
 
     Private Sub REC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles REC.Click
